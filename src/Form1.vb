@@ -18,6 +18,11 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Lotto Calculator v." & Application.ProductVersion
+        ' Under Mono, clicks on NumericUpDown1's text box and arrows stay with those parts; this
+        ' hands them on to NumericUpDown1_Click, as Windows raises the control's own Click.
+        For Each Parte As Control In NumericUpDown1.Controls
+            AddHandler Parte.Click, AddressOf NumericUpDown1_Click
+        Next
     End Sub
 
     ''' <summary>

@@ -14,14 +14,14 @@ Partial Class Form3
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(20, 60)
+        Me.Label1.Location = New System.Drawing.Point(20, 20)
         Me.Label1.Name = "Label1"
         Me.Label1.Text = "Codice di licenza:"
         '
         'Label9
         '
         Me.Label9.AutoSize = True
-        Me.Label9.Location = New System.Drawing.Point(150, 60)
+        Me.Label9.Location = New System.Drawing.Point(150, 20)
         Me.Label9.Name = "Label9"
         Me.Label9.Text = "Nessuno"
         '

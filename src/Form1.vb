@@ -332,14 +332,14 @@ Public Class Form1
             'Calcolo Ricavo Ambetto=====================================================================================================================================================================================================================================
 
             Dim Ennupla_Ambetti As String = Genera_AMBETTI(Ennupla_Reale_Gioco)
-            Dim Giocata_Ambetto As String() = Ennupla_Ambetti.Split("|")
+            Dim Giocata_Ambetto As String() = Ennupla_Ambetti.Split({"|"c}, StringSplitOptions.RemoveEmptyEntries)
 
             Label26.Text = Ennupla_Ambetti
 
             If Ennupla_Reale_Gioco <> "" Then
 
-                ' This counts the pieces after splitting on "|", so it equals the number of
-                ' generated pairs only when at least one pair exists.
+                ' This counts the generated pairs. A single number has none, and then the
+                ' ambetto pays 0.
                 Dim Combinazioni_Reali As Int32 = Giocata_Ambetto.Length
 
                 Label27.Text = "Numeri in gioco: " & Ennupla_Reale_Gioco & " - combinazioni reali: " & Combinazioni_Reali
@@ -347,7 +347,7 @@ Public Class Form1
                 ' so this ambetto step must stay after them. The ambetto payout is stake × net
                 ' factor × (ambetti × 260) / combinations. For example, with "10.20", 1 ambetto, a
                 ' 1.00 stake and 6% tax: 1 × 0.94 × 260 / 4 = 61.10.
-                Ricavi(5) = NumericUpDown7.Value * Correttivo_Tasse * ((CSng(NumericUpDown10.Value) * 260) / Combinazioni_Reali)
+                Ricavi(5) = If(Combinazioni_Reali = 0, 0, NumericUpDown7.Value * Correttivo_Tasse * ((CSng(NumericUpDown10.Value) * 260) / Combinazioni_Reali))
                 Label22.Text = Format(Ricavi(5), "0.00")
             Else
 
@@ -855,9 +855,9 @@ TORNA_INIZIO:
                 Next
             Next
 
-            If Numeri_Corretti > Giocata_Originale.Length Then
+            If Numeri_Corretti > Giocata_Originale.Length Or Giocata_Originale.Length > NumericUpDown1.Maximum Then
 
-                If MsgBox("I numeri contengono un duplicato." & vbCrLf & "Vuoi reinserire i numeri correttamente?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                If MsgBox(If(Numeri_Corretti > Giocata_Originale.Length, "I numeri contengono un duplicato.", "Si possono giocare al massimo 10 numeri.") & vbCrLf & "Vuoi reinserire i numeri correttamente?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     GoTo TORNA_INIZIO
                 Else
                     Ennupla_Reale_Gioco = ""
@@ -871,14 +871,14 @@ TORNA_INIZIO:
             Me.TopMost = True
             Form2.Stringa_Numeri_Selezionati_OK = Ennupla_Reale_Gioco
             Dim AMBETTI As String = Genera_AMBETTI(Ennupla_Reale_Gioco)
-            Dim Array_AMBETTI As String() = AMBETTI.Split("|")
+            Dim Array_AMBETTI As String() = AMBETTI.Split({"|"c}, StringSplitOptions.RemoveEmptyEntries)
             NumericUpDown1.Value = Giocata_Originale.Length
             Dim Combinazioni_Reali As Int32 = Array_AMBETTI.Length
             Label27.Text = "Numeri in gioco: " & Ennupla_Reale_Gioco & " - combinazioni reali: " & Combinazioni_Reali
             ' Correttivo_Tasse is whatever the last MATRICE_QUOTE call left, or 0.94 if no
             ' calculation has run yet.
-            Label22.Text = Format(NumericUpDown7.Value * Correttivo_Tasse * ((CSng(NumericUpDown10.Value) * 260) / Combinazioni_Reali), "0.00")
             Reset_Ricavi()
+            Label22.Text = Format(If(Combinazioni_Reali = 0, 0, NumericUpDown7.Value * Correttivo_Tasse * ((CSng(NumericUpDown10.Value) * 260) / Combinazioni_Reali)), "0.00")
             Form2.reset()
 
 

@@ -76,7 +76,7 @@ Public Class Form2
             Stringa_Numeri_Selezionati_OK = String.Join(".", Numeri.ToArray())
             Form1.Ennupla_Reale_Gioco = Stringa_Numeri_Selezionati_OK
             Form1.NumericUpDown1.Value = Numeri.Count
-            Form1.Label27.Text = "Numeri in gioco: " & Stringa_Numeri_Selezionati_OK & " - combinazioni reali: " & Form1.Genera_AMBETTI(Stringa_Numeri_Selezionati_OK).Split("|").Length
+            Form1.Label27.Text = "Numeri in gioco: " & Stringa_Numeri_Selezionati_OK & " - combinazioni reali: " & Form1.Genera_AMBETTI(Stringa_Numeri_Selezionati_OK).Split({"|"c}, StringSplitOptions.RemoveEmptyEntries).Length
         End If
         Form1.Enabled = True
         Me.Hide()

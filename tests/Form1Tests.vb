@@ -55,6 +55,11 @@ Public Class Form1Tests
         Assert.Equal("10.12|11.09", F.Label26.Text)
         Assert.Equal("Numeri in gioco: 10.11 - combinazioni reali: 2", F.Label27.Text)
         Assert.Equal("122.20", F.Label22.Text)
+
+        F.Ennupla_Reale_Gioco = "10"
+        F.Button1.PerformClick()
+        Assert.Equal("Numeri in gioco: 10 - combinazioni reali: 0", F.Label27.Text)
+        Assert.Equal("0.00", F.Label22.Text)
     End Sub
 
     <Fact>
@@ -129,11 +134,11 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub InputBox_Previsioni_richiede_su_numero_fuori_campo_duplicato_o_vuoto()
+    Public Sub InputBox_Previsioni_richiede_su_numero_fuori_campo_duplicato_oltre_10_o_vuoto()
         Dim F As Form1 = Nuovo_Form1()
-        Rispondi("10.95", DialogResult.Yes, "5.05.7", DialogResult.Yes, "", DialogResult.No)
+        Rispondi("10.95", DialogResult.Yes, "5.05.7", DialogResult.Yes, "1.2.3.4.5.6.7.8.9.10.11", DialogResult.Yes, "", DialogResult.No)
         F.InputBoxPrevisioniToolStripMenuItem.PerformClick()
-        Assert.Equal(6, Domande)
+        Assert.Equal(8, Domande)
         Assert.Equal("", F.Ennupla_Reale_Gioco)
         Assert.StartsWith("Per il calcolo degli ambetti", F.Label27.Text)
     End Sub

@@ -36,14 +36,14 @@ Public Class Form1
         Dim Giocata_Originale As String() = Previsione.Split(".")
 
         Dim Numeri_Giocati As New ArrayList
-        Dim Numeri_Nongiocati As New ArrayList
+        Dim Altri_Numeri As New ArrayList
         Dim Totale_Estrazione As New ArrayList
         Dim Ambetto_Finale As String = ""
         Dim Check_Duplicati As Integer = 0
 
         For Each Numeri_Estrazione In Giocata_Originale
             Numeri_Giocati.Add(Numeri_Estrazione)
-            Numeri_Nongiocati.Add(Numeri_Estrazione)
+            Altri_Numeri.Add(Numeri_Estrazione)
         Next
 
 
@@ -51,22 +51,22 @@ Public Class Form1
 
             ' Remove drops only the first matching entry. The list is refilled from the full entry
             ' after each pass, so every outer number sees all the others.
-            Numeri_Nongiocati.Remove(Numeri_Estrazione)
+            Altri_Numeri.Remove(Numeri_Estrazione)
 
-            For Each NumArray In Numeri_Nongiocati
+            For Each Altro_Numero In Altri_Numeri
 
-                Dim CODICE_EXTRA As Int16 = NumArray
+                Dim Valore_Altro_Numero As Int16 = Altro_Numero
 
-                Dim Valore_Ambetto_Ritardo As Int32 = CODICE_EXTRA + 1
-                Dim Valore_Ambetto_Anticipo As Int32 = CODICE_EXTRA - 1
+                Dim Valore_Ambetto_Ritardo As Int32 = Valore_Altro_Numero + 1
+                Dim Valore_Ambetto_Anticipo As Int32 = Valore_Altro_Numero - 1
 
                 ' These wraps keep the neighbours inside 1–90. For example, 1's lower neighbour is
                 ' 90 and 90's upper neighbour is 1.
-                If CODICE_EXTRA = 1 Then
+                If Valore_Altro_Numero = 1 Then
                     Valore_Ambetto_Anticipo = 90
                 End If
 
-                If CODICE_EXTRA = 90 Then
+                If Valore_Altro_Numero = 90 Then
                     Valore_Ambetto_Ritardo = 1
                 End If
 
@@ -75,8 +75,8 @@ Public Class Form1
                     Check_Duplicati = 0
                     ' The comparison converts the string token to a number, so "05" and "5" match.
                     ' A neighbour that was already entered produces no pair.
-                    For Each NumeroPresente_Dopo_Anticipo In Giocata_Originale
-                        If Valore_Ambetto_Anticipo = NumeroPresente_Dopo_Anticipo Then
+                    For Each Numero_Presente In Giocata_Originale
+                        If Valore_Ambetto_Anticipo = Numero_Presente Then
                             Check_Duplicati = Check_Duplicati + 1
                         End If
                     Next
@@ -89,8 +89,8 @@ Public Class Form1
 
                 If Valore_Ambetto_Ritardo <> CByte(Numeri_Estrazione) Then
                     Check_Duplicati = 0
-                    For Each NumeroPresente_Dopo_Anticipo In Giocata_Originale
-                        If Valore_Ambetto_Ritardo = NumeroPresente_Dopo_Anticipo Then
+                    For Each Numero_Presente In Giocata_Originale
+                        If Valore_Ambetto_Ritardo = Numero_Presente Then
                             Check_Duplicati = Check_Duplicati + 1
                         End If
                     Next
@@ -101,10 +101,10 @@ Public Class Form1
                 End If
 
             Next
-            Numeri_Nongiocati.Clear()
+            Altri_Numeri.Clear()
 
-            For Each Numero_Questra_Ambetto In Giocata_Originale
-                Numeri_Nongiocati.Add(Numero_Questra_Ambetto)
+            For Each Numero_Originale In Giocata_Originale
+                Altri_Numeri.Add(Numero_Originale)
             Next
         Next
 
@@ -381,12 +381,12 @@ Public Class Form1
             Dim Spese_Stimate As Decimal = NumericUpDown2.Value + NumericUpDown3.Value + NumericUpDown4.Value + NumericUpDown5.Value + NumericUpDown6.Value + NumericUpDown7.Value
             ' The revenue total is read back from the label texts, not from Ricavi. Every one of
             ' these labels must therefore hold text that CSng can parse in the current culture.
-            Dim Ricavo_Singolo_dai_4_label As Single = CSng(Label17.Text) + CSng(Label18.Text) + CSng(Label19.Text) + CSng(Label20.Text) + CSng(Label21.Text) + CSng(Label22.Text)
+            Dim Ricavo_Singolo_dai_label As Single = CSng(Label17.Text) + CSng(Label18.Text) + CSng(Label19.Text) + CSng(Label20.Text) + CSng(Label21.Text) + CSng(Label22.Text)
             Dim Ricavo_Singolo_dalla_numerica As Single = Spese_Stimate
 
             ToolStripStatusLabel2.Text = Format(Spese_Stimate, "0.00")
-            ToolStripStatusLabel4.Text = Format(Ricavo_Singolo_dai_4_label, "0.00")
-            ToolStripStatusLabel6.Text = Format(Ricavo_Singolo_dai_4_label - Ricavo_Singolo_dalla_numerica, "0.00")
+            ToolStripStatusLabel4.Text = Format(Ricavo_Singolo_dai_label, "0.00")
+            ToolStripStatusLabel6.Text = Format(Ricavo_Singolo_dai_label - Ricavo_Singolo_dalla_numerica, "0.00")
 
 
         End If
@@ -532,7 +532,7 @@ Public Class Form1
     End Function
     Public Function fattoriale(ByVal N As UInt64) As UInt64
         Dim Risultato As UInt64
-        Dim controatore As UInt64
+        Dim contatore As UInt64
         Dim limite As UInt64
 
         'il primo valore che calcolo nel fattoriale e' 1 * il numero di partenza (N)
@@ -540,14 +540,14 @@ Public Class Form1
         'per controllare quante volte devo ripetere il calcolo imposto il numero di partenza uguale al limite
         limite = N
         'il contatore parte da 1 e deve raggiungere il limite
-        controatore = 1
-        'continuo il ciclo fintanto che il controatore raggiunge il limite
-        While controatore <= limite
+        contatore = 1
+        'continuo il ciclo fintanto che il contatore raggiunge il limite
+        While contatore <= limite
             'ad ogni ripetizione
-            'il risultato si ricalcola con: risultato * controatore
-            Risultato = controatore * Risultato
-            'incremento il controatore senno il ciclo non finirebbe mai 
-            controatore += 1
+            'il risultato si ricalcola con: risultato * contatore
+            Risultato = contatore * Risultato
+            'incremento il contatore senno il ciclo non finirebbe mai 
+            contatore += 1
         End While
 
         'gestione del valore 0

@@ -37,7 +37,6 @@ Public Class Form1
 
         Dim Numeri_Giocati As New ArrayList
         Dim Altri_Numeri As New ArrayList
-        Dim Totale_Estrazione As New ArrayList
         Dim Ambetto_Finale As String = ""
         Dim Check_Duplicati As Integer = 0
 
@@ -109,11 +108,8 @@ Public Class Form1
         Next
 
         If Ambetto_Finale.Length > 0 Then
-            Dim Lunghezza_Stringa_Ricavata4Valorizzazione As Int32 = Ambetto_Finale.Length
-
-
             ' This drops the trailing "|" left by the last pair.
-            Ambetto_Finale = Strings.Left(Ambetto_Finale, Lunghezza_Stringa_Ricavata4Valorizzazione - 1)
+            Ambetto_Finale = Strings.Left(Ambetto_Finale, Ambetto_Finale.Length - 1)
         End If
 
         Return Ambetto_Finale
@@ -382,11 +378,10 @@ Public Class Form1
             ' The revenue total is read back from the label texts, not from Ricavi. Every one of
             ' these labels must therefore hold text that CSng can parse in the current culture.
             Dim Ricavo_Singolo_dai_label As Single = CSng(Label17.Text) + CSng(Label18.Text) + CSng(Label19.Text) + CSng(Label20.Text) + CSng(Label21.Text) + CSng(Label22.Text)
-            Dim Ricavo_Singolo_dalla_numerica As Single = Spese_Stimate
 
             ToolStripStatusLabel2.Text = Format(Spese_Stimate, "0.00")
             ToolStripStatusLabel4.Text = Format(Ricavo_Singolo_dai_label, "0.00")
-            ToolStripStatusLabel6.Text = Format(Ricavo_Singolo_dai_label - Ricavo_Singolo_dalla_numerica, "0.00")
+            ToolStripStatusLabel6.Text = Format(Ricavo_Singolo_dai_label - Spese_Stimate, "0.00")
 
 
         End If
